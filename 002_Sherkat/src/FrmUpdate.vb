@@ -1,0 +1,60 @@
+Imports System.Data.OleDb
+
+Public Class FrmUpdate
+    Private Sub Btn_New_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_New.Click
+        Try
+            If txtNumFact.Text = "" Or txtNameCustomer.Text = "" Then
+                MsgBox("شماره فاکتور  و  نام مشتری را وارد نمائید", MsgBoxStyle.OkOnly, "")
+                Exit Sub
+            End If
+            ' A non-numeric invoice number ends the save without any message.
+            If Not IsNumeric(txtNumFact.Text) Then
+                Exit Sub
+            End If
+            Dim connect As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & My.Application.Info.DirectoryPath & "\db.mdb")
+            Dim T As String = mskDate.Text
+            ' When the today's-date box is checked, the value from DateShamsi replaces whatever
+            ' was typed in the masked date.
+            If ChDate.Checked = True Then
+                T = DateShamsi()
+            End If
+            ' OleDb ignores parameter names and binds by position, so the AddWithValue calls below
+            ' must stay in the same order as the placeholders here. Month, Group and Date are
+            ' bracketed because they are reserved words in Jet SQL.
+            Dim Add As New OleDbCommand("UPDATE Tbl_db SET NameCustomer=@NameCustomer,City=@City,Masoolpey=@Masoolpey,MasoolNasb=@MasoolNasb,[Month]=@Month,[Group]=@Group,Adr=@Adr,Mobile=@Mobile,Tell=@Tell,[Date]=@Date,other=@other WHERE NumFact=@NumFact", connect)
+            Add.Parameters.AddWithValue("@NameCustomer", txtNameCustomer.Text)
+            Add.Parameters.AddWithValue("@City", txtCity.Text)
+            Add.Parameters.AddWithValue("@Masoolpey", txtMasoolPey.Text)
+            Add.Parameters.AddWithValue("@MasoolNasb", txtMasoolNasb.Text)
+            Add.Parameters.AddWithValue("@Month", cmbMonth.Text)
+            Add.Parameters.AddWithValue("@Group", cmbGroup.Text)
+            Add.Parameters.AddWithValue("@Adr", txtadr.Text)
+            Add.Parameters.AddWithValue("@Mobile", txtmobile.Text)
+            Add.Parameters.AddWithValue("@Tell", txtTell.Text)
+            Add.Parameters.AddWithValue("@Date", T)
+            Add.Parameters.AddWithValue("@other", txtOther.Text)
+            Add.Parameters.AddWithValue("@NumFact", txtNumFact.Text)
+            connect.Open()
+            Add.ExecuteNonQuery()
+            connect.Close()
+            txtNumFact.Text = "" : txtadr.Text = "" : txtCity.Text = "" : txtMasoolNasb.Text = "" : txtMasoolPey.Text = "" : txtmobile.Text = "" : txtNameCustomer.Text = "" : txtOther.Text = "" : txtTell.Text = "" : mskDate.Text = ""
+            ' Both lists are filled in the designer, so index 0 always exists.
+            cmbGroup.SelectedIndex = 0 : cmbMonth.SelectedIndex = 0
+            txtNumFact.Focus()
+            MessageBox.Show("اطلاعات با موفقیت ویرایش شد", "")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+    Private Sub FrmUpdate_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+        If e.KeyData = Keys.Enter Then
+            Btn_New_Click(sender, e)
+        End If
+    End Sub
+    Private Sub FrmUpdate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        cmbMonth.SelectedIndex = 0
+    End Sub
+    Private Sub BtnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExit.Click
+        Me.Close()
+    End Sub
+End Class
