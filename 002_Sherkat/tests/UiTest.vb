@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports Mono.Data.Sqlite
 
 ''' <summary>
 ''' Each test starts from a fresh copy of the shipped db.mdb and from the program's main window,
@@ -9,15 +10,42 @@ Public MustInherit Class UiTest
 
     Protected ReadOnly Main As Global.Sherkat.Form1
 
+    Private Shared ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory
+    Private Shared ReadOnly Database As String = "Data Source=" & IO.Path.Combine(Folder, "db.mdb")
+
     Protected Sub New()
-        Dim folder As String = AppDomain.CurrentDomain.BaseDirectory
-        IO.File.Copy(IO.Path.Combine(folder, "shipped.mdb"), IO.Path.Combine(folder, "db.mdb"), True)
+        IO.File.Copy(IO.Path.Combine(Folder, "shipped.mdb"), IO.Path.Combine(Folder, "db.mdb"), True)
         Dim app As New Global.Sherkat.My.MyApplication
         Dim flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
         app.GetType().GetMethod("OnCreateMainForm", flags).Invoke(app, Nothing)
         Main = CType(app.GetType().GetProperty("MainForm", flags).GetValue(app), Global.Sherkat.Form1)
         Main.Show()
     End Sub
+
+    ''' <summary>Stores invoices straight into db.mdb: number, customer, group and month.</summary>
+    Protected Shared Sub Seed(ParamArray ByVal invoices As String()())
+        Using connection As New SqliteConnection(Database)
+            connection.Open()
+            For Each invoice As String() In invoices
+                Using insert As New SqliteCommand("INSERT INTO Tbl_db (NumFact, NameCustomer, [Group], [Month]) VALUES (@n, @c, @g, @m)", connection)
+                    insert.Parameters.AddWithValue("@n", invoice(0))
+                    insert.Parameters.AddWithValue("@c", invoice(1))
+                    insert.Parameters.AddWithValue("@g", invoice(2))
+                    insert.Parameters.AddWithValue("@m", invoice(3))
+                    insert.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>The rows of Tbl_db in db.mdb, in the order they were stored.</summary>
+    Protected Shared Function Stored() As DataTable
+        Dim table As New DataTable
+        Using adapter As New SqliteDataAdapter("SELECT * FROM Tbl_db ORDER BY ID", Database)
+            adapter.Fill(table)
+        End Using
+        Return table
+    End Function
 
     ''' <summary>Runs the action, answering each message box it shows; returns their texts.</summary>
     Protected Shared Function Answering(ByVal answer As DialogResult, ByVal action As Action) As List(Of String)
