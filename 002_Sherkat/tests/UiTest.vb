@@ -22,16 +22,18 @@ Public MustInherit Class UiTest
         Main.Show()
     End Sub
 
-    ''' <summary>Stores invoices straight into db.mdb: number, customer, group and month.</summary>
+    Private Shared ReadOnly Fields As String() = {"NumFact", "NameCustomer", "[Group]", "[Month]", "City", "MasoolPey", "MasoolNasb", "Adr", "Mobile", "Tell", "[Date]", "Other"}
+
+    ''' <summary>Stores invoices straight into db.mdb, each value for the field in the same place of Fields.</summary>
     Protected Shared Sub Seed(ParamArray ByVal invoices As String()())
         Using connection As New SqliteConnection(Database)
             connection.Open()
             For Each invoice As String() In invoices
-                Using insert As New SqliteCommand("INSERT INTO Tbl_db (NumFact, NameCustomer, [Group], [Month]) VALUES (@n, @c, @g, @m)", connection)
-                    insert.Parameters.AddWithValue("@n", invoice(0))
-                    insert.Parameters.AddWithValue("@c", invoice(1))
-                    insert.Parameters.AddWithValue("@g", invoice(2))
-                    insert.Parameters.AddWithValue("@m", invoice(3))
+                Dim markers As IEnumerable(Of String) = invoice.Select(Function(value, i) "@p" & i)
+                Using insert As New SqliteCommand("INSERT INTO Tbl_db (" & String.Join(", ", Fields.Take(invoice.Length)) & ") VALUES (" & String.Join(", ", markers) & ")", connection)
+                    For i As Integer = 0 To invoice.Length - 1
+                        insert.Parameters.AddWithValue("@p" & i, invoice(i))
+                    Next
                     insert.ExecuteNonQuery()
                 End Using
             Next
