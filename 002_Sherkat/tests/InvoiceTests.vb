@@ -5,24 +5,9 @@ Public Class InvoiceTests
     Private Const Saved As String = "اطلاعات با موفقیت در بانک اطلاعاتی ثبت شد"
     Private Const NumberAndName As String = "شماره فاکتور  و  نام مشتری را وارد نمائید"
 
-    Private Function OpenAdd() As Global.Sherkat.FrmAdd
-        Main.BtnNew.PerformClick()
-        Return CType(Application.OpenForms("FrmAdd"), Global.Sherkat.FrmAdd)
-    End Function
-
-    Private Function OpenUpdate() As Global.Sherkat.FrmUpdate
-        Main.BtnUpdate.PerformClick()
-        Return CType(Application.OpenForms("FrmUpdate"), Global.Sherkat.FrmUpdate)
-    End Function
-
-    Private Function OpenDelete() As Global.Sherkat.FrmDelete
-        Main.BtnDelete.PerformClick()
-        Return CType(Application.OpenForms("FrmDelete"), Global.Sherkat.FrmDelete)
-    End Function
-
     <Fact>
     Public Sub AddStoresTheInvoiceDatedToday()
-        Dim add As Global.Sherkat.FrmAdd = OpenAdd()
+        Dim add As Global.Sherkat.FrmAdd = Open(Of Global.Sherkat.FrmAdd)(Main.BtnNew)
         add.txtNumFact.Text = "1001"
         add.txtNameCustomer.Text = "علی رضایی"
         add.txtCity.Text = "تهران"
@@ -41,7 +26,7 @@ Public Class InvoiceTests
     <Fact>
     Public Sub AddStoresNothingWithoutANewNumericNumberAndAName()
         Seed({"1001", "علی", "خانگی", "مهر"})
-        Dim add As Global.Sherkat.FrmAdd = OpenAdd()
+        Dim add As Global.Sherkat.FrmAdd = Open(Of Global.Sherkat.FrmAdd)(Main.BtnNew)
         add.txtNumFact.Text = "1002"
         Assert.Equal({NumberAndName}, Answering(Sub() add.Btn_New.PerformClick()))
         add.txtNameCustomer.Text = "مریم"
@@ -54,7 +39,7 @@ Public Class InvoiceTests
 
     <Fact>
     Public Sub AddStoresTheTypedDateWhenTodayIsUnchecked()
-        Dim add As Global.Sherkat.FrmAdd = OpenAdd()
+        Dim add As Global.Sherkat.FrmAdd = Open(Of Global.Sherkat.FrmAdd)(Main.BtnNew)
         add.txtNumFact.Text = "1001"
         add.txtNameCustomer.Text = "علی"
         add.ChDate.Checked = False
@@ -73,13 +58,13 @@ Public Class InvoiceTests
 
     <Fact>
     Public Sub EnterSavesInAddAndEdit()
-        Dim add As Global.Sherkat.FrmAdd = OpenAdd()
+        Dim add As Global.Sherkat.FrmAdd = Open(Of Global.Sherkat.FrmAdd)(Main.BtnNew)
         add.txtNumFact.Text = "1001"
         add.txtNameCustomer.Text = "علی"
         Assert.Equal({Saved}, Answering(Sub() PressEnter(add.txtNumFact)))
         add.Close()
 
-        Dim update As Global.Sherkat.FrmUpdate = OpenUpdate()
+        Dim update As Global.Sherkat.FrmUpdate = Open(Of Global.Sherkat.FrmUpdate)(Main.BtnUpdate)
         update.txtNumFact.Text = "1001"
         update.txtNameCustomer.Text = "مریم"
         Assert.Equal({"اطلاعات با موفقیت ویرایش شد"}, Answering(Sub() PressEnter(update.txtCity)))
@@ -89,7 +74,7 @@ Public Class InvoiceTests
     <Fact>
     Public Sub EditChangesTheInvoiceWithThatNumber()
         Seed({"1001", "علی", "خانگی", "مهر"}, {"1002", "مریم", "خانگی", "مهر"})
-        Dim update As Global.Sherkat.FrmUpdate = OpenUpdate()
+        Dim update As Global.Sherkat.FrmUpdate = Open(Of Global.Sherkat.FrmUpdate)(Main.BtnUpdate)
         update.txtNumFact.Text = "1002"
         update.txtNameCustomer.Text = "مریم احمدی"
         update.txtCity.Text = "شیراز"
@@ -105,7 +90,7 @@ Public Class InvoiceTests
     <Fact>
     Public Sub EditNeedsANumberAndAName()
         Seed({"1001", "علی", "خانگی", "مهر"})
-        Dim update As Global.Sherkat.FrmUpdate = OpenUpdate()
+        Dim update As Global.Sherkat.FrmUpdate = Open(Of Global.Sherkat.FrmUpdate)(Main.BtnUpdate)
         update.txtNumFact.Text = "1001"
         Assert.Equal({NumberAndName}, Answering(Sub() update.Btn_New.PerformClick()))
         Assert.Equal("علی", Stored().Rows(0)("NameCustomer"))
@@ -114,7 +99,7 @@ Public Class InvoiceTests
     <Fact>
     Public Sub ListShowsEveryInvoiceAndPicksTheClickedOne()
         Seed({"1001", "علی", "خانگی", "مهر"}, {"1002", "مریم", "صنعتی", "آبان"})
-        Dim delete As Global.Sherkat.FrmDelete = OpenDelete()
+        Dim delete As Global.Sherkat.FrmDelete = Open(Of Global.Sherkat.FrmDelete)(Main.BtnDelete)
         Assert.Equal(2, delete.DGVD.Rows.Count)
         Assert.False(delete.DGVD.Columns("ID").Visible)
         Assert.Equal("شماره فاکتور", delete.DGVD.Columns("NumFact").HeaderText)
@@ -132,7 +117,7 @@ Public Class InvoiceTests
     <Fact>
     Public Sub DeleteRemovesThatInvoiceAfterYes()
         Seed({"1001", "علی", "خانگی", "مهر"}, {"1002", "مریم", "صنعتی", "آبان"})
-        Dim delete As Global.Sherkat.FrmDelete = OpenDelete()
+        Dim delete As Global.Sherkat.FrmDelete = Open(Of Global.Sherkat.FrmDelete)(Main.BtnDelete)
         delete.txtDelete.Text = "1001"
         Assert.Equal(2, Answering(DialogResult.Yes, Sub() delete.BtnDelete.PerformClick()).Count)
         Assert.Equal("1002", Stored().Rows.Cast(Of DataRow).Single()("NumFact"))
@@ -142,7 +127,7 @@ Public Class InvoiceTests
     <Fact>
     Public Sub DeleteAllEmptiesTheTableAfterYes()
         Seed({"1001", "علی", "خانگی", "مهر"}, {"1002", "مریم", "صنعتی", "آبان"})
-        Dim delete As Global.Sherkat.FrmDelete = OpenDelete()
+        Dim delete As Global.Sherkat.FrmDelete = Open(Of Global.Sherkat.FrmDelete)(Main.BtnDelete)
         Assert.Equal(2, Answering(DialogResult.Yes, Sub() delete.BtnDeleteAll.PerformClick()).Count)
         Assert.Equal(0, Stored().Rows.Count)
         Assert.Equal(0, delete.DGVD.Rows.Count)
@@ -151,7 +136,7 @@ Public Class InvoiceTests
     <Fact>
     Public Sub DeleteKeepsEverythingWithoutAValidNumberOrAfterNo()
         Seed({"1001", "علی", "خانگی", "مهر"})
-        Dim delete As Global.Sherkat.FrmDelete = OpenDelete()
+        Dim delete As Global.Sherkat.FrmDelete = Open(Of Global.Sherkat.FrmDelete)(Main.BtnDelete)
         Assert.Equal({"شماره فاکتور را وارد نمائید"}, Answering(Sub() delete.BtnDelete.PerformClick()))
         delete.txtDelete.Text = "abc"
         Assert.Equal({"اطلاعات وارد شده معتبر نمی باشد"}, Answering(Sub() delete.BtnDelete.PerformClick()))

@@ -4,12 +4,7 @@ Public Class SearchTests
 
     Private Function OpenSearch() As Global.Sherkat.FrmSearch
         Seed({"1001", "علی", "خانگی", "مهر"}, {"1002", "مریم", "صنعتی", "آبان"})
-        Main.BtnSearch.PerformClick()
-        Return CType(Application.OpenForms("FrmSearch"), Global.Sherkat.FrmSearch)
-    End Function
-
-    Private Shared Function Report() As Global.Sherkat.FrmReport
-        Return CType(Application.OpenForms("FrmReport"), Global.Sherkat.FrmReport)
+        Return Open(Of Global.Sherkat.FrmSearch)(Main.BtnSearch)
     End Function
 
     Private Shared Function Shown(ByVal grid As DataGridView) As String()
@@ -75,8 +70,7 @@ Public Class SearchTests
     <Fact>
     Public Sub ReportOfEverythingShowsEveryInvoice()
         Dim search As Global.Sherkat.FrmSearch = OpenSearch()
-        search.BtnAllReport.PerformClick()
-        Assert.Equal({"1001", "1002"}, Shown(Report().CrystalReportViewer1))
+        Assert.Equal({"1001", "1002"}, Shown(Open(Of Global.Sherkat.FrmReport)(search.BtnAllReport).CrystalReportViewer1))
     End Sub
 
     <Fact>
@@ -84,15 +78,13 @@ Public Class SearchTests
         Dim search As Global.Sherkat.FrmSearch = OpenSearch()
         search.cmbSearch.SelectedIndex = 0
         search.txtSearch.Text = "1002"
-        search.BtnReportInGridview.PerformClick()
-        Assert.Equal({"1002"}, Shown(Report().CrystalReportViewer1))
+        Assert.Equal({"1002"}, Shown(Open(Of Global.Sherkat.FrmReport)(search.BtnReportInGridview).CrystalReportViewer1))
     End Sub
 
     <Fact>
     Public Sub ConsoleRunsTheTypedStatementUntilItCloses()
         Dim search As Global.Sherkat.FrmSearch = OpenSearch()
-        search.BtnProgramming.PerformClick()
-        Dim console As Global.Sherkat.Fcode = CType(Application.OpenForms("Fcode"), Global.Sherkat.Fcode)
+        Dim console As Global.Sherkat.Fcode = Open(Of Global.Sherkat.Fcode)(search.BtnProgramming)
         console.TextBox1.Text = "Select * From Tbl_db Where [Group]='صنعتی'"
         console.BtnSQL.PerformClick()
         Assert.Equal({"1002"}, Shown(search.DGVS))
@@ -104,8 +96,7 @@ Public Class SearchTests
     <Fact>
     Public Sub ConsoleShowsTheErrorOfAFailingStatement()
         Dim search As Global.Sherkat.FrmSearch = OpenSearch()
-        search.BtnProgramming.PerformClick()
-        Dim console As Global.Sherkat.Fcode = CType(Application.OpenForms("Fcode"), Global.Sherkat.Fcode)
+        Dim console As Global.Sherkat.Fcode = Open(Of Global.Sherkat.Fcode)(search.BtnProgramming)
         console.TextBox1.Text = "Select * From Nowhere"
         Assert.Contains("Nowhere", Answering(Sub() console.BtnSQL.PerformClick()).Single())
     End Sub

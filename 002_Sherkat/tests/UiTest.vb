@@ -22,6 +22,12 @@ Public MustInherit Class UiTest
         Main.Show()
     End Sub
 
+    ''' <summary>Clicks the button and returns the form of type T that it opened.</summary>
+    Protected Shared Function Open(Of T As Form)(ByVal button As Button) As T
+        button.PerformClick()
+        Return CType(Application.OpenForms(GetType(T).Name), T)
+    End Function
+
     Private Shared ReadOnly Fields As String() = {"NumFact", "NameCustomer", "[Group]", "[Month]", "City", "MasoolPey", "MasoolNasb", "Adr", "Mobile", "Tell", "[Date]", "Other"}
 
     ''' <summary>Stores invoices straight into db.mdb, each value for the field in the same place of Fields.</summary>
