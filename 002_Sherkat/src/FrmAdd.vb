@@ -26,7 +26,7 @@ Public Class FrmAdd
             ObjCom_test_Exit_NumFact.Parameters.AddWithValue("@NumFact", txtNumFact.Text)
 
             Dim MyReader As OleDbDataReader
-            Dim NumFact As Integer
+            Dim NumFact As Integer?
             ObjCon_Add.Open()
             MyReader = ObjCom_test_Exit_NumFact.ExecuteReader
             While MyReader.Read
@@ -34,7 +34,7 @@ Public Class FrmAdd
             End While
 
 
-            If NumFact > 0 Then
+            If NumFact.HasValue Then
                 MessageBox.Show("عدد وارد شده تکراری است" & vbNewLine & "عدد دیگری را امتحان کنید", "", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 ObjCon_Add.Close()
                 MyReader.Close()
@@ -90,11 +90,15 @@ Public Class FrmAdd
 
 
             ObjCon_Add.Open()
-            Com_RecordADD.ExecuteNonQuery()
-            ObjCon_Add.Close()
+            Try
+                Com_RecordADD.ExecuteNonQuery()
+            Finally
+                ObjCon_Add.Close()
+            End Try
             MessageBox.Show("اطلاعات با موفقیت در بانک اطلاعاتی ثبت شد", "", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         txtNumFact.Text = ""

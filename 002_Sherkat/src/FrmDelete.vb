@@ -24,9 +24,15 @@ Public Class FrmDelete
         cmd.CommandType = CommandType.Text
         ' There is no WHERE clause, so every row of Tbl_db is removed.
         cmd.CommandText = "Delete * From Tbl_db"
-        ConnectionString.Open()
-        cmd.ExecuteNonQuery()
-        ConnectionString.Close()
+        Try
+            ConnectionString.Open()
+            cmd.ExecuteNonQuery()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        Finally
+            ConnectionString.Close()
+        End Try
         txtDelete.Text = ""
         showINF()
         MessageBox.Show("کلیه اطلاعات با موفقیت حذف شد", "", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
@@ -62,13 +68,16 @@ Public Class FrmDelete
             cmd.Parameters.AddWithValue("@NumFact", Me.txtDelete.Text)
 
             ConnectionString.Open()
-            cmd.ExecuteNonQuery()
-            ConnectionString.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                ConnectionString.Close()
+            End Try
             txtDelete.Text = ""
             MessageBox.Show("عملیات با موفقیت انجام شد", "", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             showINF()
         Catch ex As System.Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub showINF()
@@ -88,8 +97,11 @@ Public Class FrmDelete
         DataAdapter.SelectCommand.CommandType = CommandType.Text
         DataAdapter.SelectCommand.CommandText = "Select * From Tbl_db"
         ConnectionString.Open()
-        DataAdapter.Fill(Data, "Tbl_db")
-        ConnectionString.Close()
+        Try
+            DataAdapter.Fill(Data, "Tbl_db")
+        Finally
+            ConnectionString.Close()
+        End Try
 
         DGVD.DataBindings.Add(New System.Windows.Forms.Binding("datasource", Data, "Tbl_db"))
         ' These names must match the Tbl_db fields exactly; a missing one makes Columns() return
@@ -111,7 +123,8 @@ Public Class FrmDelete
 
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVD.CellClick
         ' Clicking a row copies its invoice number, so Delete acts on that row.
-        txtDelete.Text = DGVD.CurrentRow.Cells("NumFact").Value
+        If DGVD.CurrentRow Is Nothing Then Exit Sub
+        txtDelete.Text = Convert.ToString(DGVD.CurrentRow.Cells("NumFact").Value)
     End Sub
 
     Private Sub BtnR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnR.Click

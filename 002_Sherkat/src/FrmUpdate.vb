@@ -35,8 +35,15 @@ Public Class FrmUpdate
             Add.Parameters.AddWithValue("@other", txtOther.Text)
             Add.Parameters.AddWithValue("@NumFact", txtNumFact.Text)
             connect.Open()
-            Add.ExecuteNonQuery()
-            connect.Close()
+            Try
+                ' No row holds that invoice number: the typed invoice stays in the form.
+                If Add.ExecuteNonQuery() = 0 Then
+                    MessageBox.Show("شماره فاکتور وارد شده در بانک اطلاعاتی وجود ندارد", "")
+                    Exit Sub
+                End If
+            Finally
+                connect.Close()
+            End Try
             txtNumFact.Text = "" : txtadr.Text = "" : txtCity.Text = "" : txtMasoolNasb.Text = "" : txtMasoolPey.Text = "" : txtmobile.Text = "" : txtNameCustomer.Text = "" : txtOther.Text = "" : txtTell.Text = "" : mskDate.Text = ""
             ' Both lists are filled in the designer, so index 0 always exists.
             cmbGroup.SelectedIndex = 0 : cmbMonth.SelectedIndex = 0

@@ -38,6 +38,16 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
+    Public Sub AddKeepsTheTypedInvoiceWhenTheInsertFails()
+        Execute("CREATE TRIGGER Locked BEFORE INSERT ON Tbl_db BEGIN SELECT RAISE(FAIL, 'database is locked'); END")
+        Dim add As Global.Sherkat.FrmAdd = Open(Of Global.Sherkat.FrmAdd)(Main.BtnNew)
+        add.txtNumFact.Text = "1001"
+        add.txtNameCustomer.Text = "علی"
+        Assert.Contains("database is locked", Answering(Sub() add.Btn_New.PerformClick()).Single())
+        Assert.Equal({"1001", "علی"}, {add.txtNumFact.Text, add.txtNameCustomer.Text})
+    End Sub
+
+    <Fact>
     Public Sub AddStoresTheTypedDateWhenTodayIsUnchecked()
         Dim add As Global.Sherkat.FrmAdd = Open(Of Global.Sherkat.FrmAdd)(Main.BtnNew)
         add.txtNumFact.Text = "1001"
@@ -88,12 +98,22 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
-    Public Sub EditNeedsANumberAndAName()
+    Public Sub EditNeedsAStoredNumberAndAName()
         Seed({"1001", "علی", "خانگی", "مهر"})
         Dim update As Global.Sherkat.FrmUpdate = Open(Of Global.Sherkat.FrmUpdate)(Main.BtnUpdate)
         update.txtNumFact.Text = "1001"
         Assert.Equal({NumberAndName}, Answering(Sub() update.Btn_New.PerformClick()))
+        update.txtNumFact.Text = "1002"
+        update.txtNameCustomer.Text = "مریم"
+        Assert.Equal({"شماره فاکتور وارد شده در بانک اطلاعاتی وجود ندارد"}, Answering(Sub() update.Btn_New.PerformClick()))
+        Assert.Equal({"1002", "مریم"}, {update.txtNumFact.Text, update.txtNameCustomer.Text})
         Assert.Equal("علی", Stored().Rows(0)("NameCustomer"))
+    End Sub
+
+    ''' <summary>Clicks the City cell of the row, as the mouse does.</summary>
+    Private Shared Sub ClickCell(ByVal grid As DataGridView, ByVal row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells("City")
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(3, row)})
     End Sub
 
     <Fact>
@@ -109,9 +129,13 @@ Public Class InvoiceTests
         delete.BtnR.PerformClick()
         Assert.Equal(3, delete.DGVD.Rows.Count)
 
-        delete.DGVD.CurrentCell = delete.DGVD.Rows(1).Cells("City")
-        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(delete.DGVD, {New DataGridViewCellEventArgs(3, 1)})
+        ClickCell(delete.DGVD, 1)
         Assert.Equal("1002", delete.txtDelete.Text)
+
+        Seed({Nothing, "بی شماره"})
+        delete.BtnR.PerformClick()
+        ClickCell(delete.DGVD, 3)
+        Assert.Equal("", delete.txtDelete.Text)
     End Sub
 
     <Fact>
@@ -143,6 +167,8 @@ Public Class InvoiceTests
         delete.txtDelete.Text = "1001"
         Assert.Single(Answering(DialogResult.No, Sub() delete.BtnDelete.PerformClick()))
         Assert.Single(Answering(DialogResult.No, Sub() delete.BtnDeleteAll.PerformClick()))
+        Execute("CREATE TRIGGER Locked BEFORE DELETE ON Tbl_db BEGIN SELECT RAISE(FAIL, 'database is locked'); END")
+        Assert.Contains("database is locked", Answering(DialogResult.Yes, Sub() delete.BtnDelete.PerformClick()).Last())
         Assert.Equal(1, Stored().Rows.Count)
     End Sub
 End Class

@@ -46,6 +46,16 @@ Public MustInherit Class UiTest
         End Using
     End Sub
 
+    ''' <summary>Runs the statement straight on db.mdb.</summary>
+    Protected Shared Sub Execute(ByVal sql As String)
+        Using connection As New SqliteConnection(Database)
+            connection.Open()
+            Using command As New SqliteCommand(sql, connection)
+                command.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
     ''' <summary>The rows of Tbl_db in db.mdb, in the order they were stored.</summary>
     Protected Shared Function Stored() As DataTable
         Dim table As New DataTable
