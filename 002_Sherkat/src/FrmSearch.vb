@@ -54,7 +54,7 @@ Public Class FrmSearch
                 Case 9
                     strSql = "Select * From Tbl_db Where Tell=?"
                 Case 10
-                    strSql = "Select * From Tbl_db Where Date=?"
+                    strSql = "Select * From Tbl_db Where [Date]=?"
                 Case 11
                     strSql = "Select * From Tbl_db Where Other=?"
             End Select
@@ -71,7 +71,9 @@ Public Class FrmSearch
             FrmReport.CrystalReportViewer1.ReportSource = r
             DGVS.DataBindings.Add(New Binding("datasource", ds, "Tbl_db"))
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "کانفیگ نرم افزاری", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+        Finally
+            ObjCon_Search.Close()
         End Try
     End Sub
     Public Sub s()
@@ -94,8 +96,11 @@ Public Class FrmSearch
             da.SelectCommand.CommandType = CommandType.Text
             da.SelectCommand.CommandText = CStr(strQ)
             ObjCon.Open()
-            da.Fill(ds, "Tbl_db")
-            ObjCon.Close()
+            Try
+                da.Fill(ds, "Tbl_db")
+            Finally
+                ObjCon.Close()
+            End Try
             DGVS.DataBindings.Add(New Binding("datasource", ds, "Tbl_db"))
             Dim r As New RptSherkat
             r.SetDataSource(ds)

@@ -30,6 +30,8 @@ Public Class SearchTests
         search.txtSearch.Text = "مریم"
         search.BtnSearch.PerformClick()
         Assert.Equal({"1002", "1003"}, Shown(search.DGVS))
+        Execute("DROP TABLE Tbl_db")
+        Assert.Contains("Tbl_db", Answering(Sub() search.BtnSearch.PerformClick()).Single())
     End Sub
 
     <Fact>
