@@ -19,21 +19,21 @@ Partial Class Fcode
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.TextBox1 = New System.Windows.Forms.TextBox
+        Me.txtSQL = New System.Windows.Forms.TextBox
         Me.BtnSQL = New System.Windows.Forms.Button
         Me.BtnEnd = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
-        'TextBox1
+        'txtSQL
         '
-        Me.TextBox1.Font = New System.Drawing.Font("Courier New", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox1.Location = New System.Drawing.Point(12, 12)
-        Me.TextBox1.Multiline = True
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.TextBox1.Size = New System.Drawing.Size(627, 81)
-        Me.TextBox1.TabIndex = 0
+        Me.txtSQL.Font = New System.Drawing.Font("Courier New", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtSQL.Location = New System.Drawing.Point(12, 12)
+        Me.txtSQL.Multiline = True
+        Me.txtSQL.Name = "txtSQL"
+        Me.txtSQL.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtSQL.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txtSQL.Size = New System.Drawing.Size(627, 81)
+        Me.txtSQL.TabIndex = 0
         '
         'BtnSQL
         '
@@ -60,7 +60,7 @@ Partial Class Fcode
         Me.ClientSize = New System.Drawing.Size(651, 142)
         Me.Controls.Add(Me.BtnEnd)
         Me.Controls.Add(Me.BtnSQL)
-        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.txtSQL)
         Me.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
@@ -73,7 +73,7 @@ Partial Class Fcode
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSQL As System.Windows.Forms.TextBox
     Friend WithEvents BtnSQL As System.Windows.Forms.Button
     Friend WithEvents BtnEnd As System.Windows.Forms.Button
 End Class

@@ -1,8 +1,8 @@
 Public Class Fcode
     Private Sub BtnSQL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSQL.Click
         Try
-            FrmSearch.strQ = Me.TextBox1.Text.ToString
-            FrmSearch.s()
+            FrmSearch.strQ = Me.txtSQL.Text
+            FrmSearch.showINF()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "کانفیگ نرم افزاری")
         End Try

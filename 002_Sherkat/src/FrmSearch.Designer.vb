@@ -24,7 +24,7 @@ Partial Class FrmSearch
         Me.DGVS = New System.Windows.Forms.DataGridView()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.cmbMonth = New System.Windows.Forms.ComboBox()
-        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.cmbGroup = New System.Windows.Forms.ComboBox()
         Me.BtnRefr = New System.Windows.Forms.Button()
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
         Me.BtnEnd = New System.Windows.Forms.Button()
@@ -65,7 +65,7 @@ Partial Class FrmSearch
         '
         Me.GroupBox1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.GroupBox1.Controls.Add(Me.cmbMonth)
-        Me.GroupBox1.Controls.Add(Me.ComboBox1)
+        Me.GroupBox1.Controls.Add(Me.cmbGroup)
         Me.GroupBox1.Controls.Add(Me.BtnRefr)
         Me.GroupBox1.Controls.Add(Me.BtnEnd)
         Me.GroupBox1.Controls.Add(Me.BtnSearch)
@@ -90,15 +90,15 @@ Partial Class FrmSearch
         Me.cmbMonth.TabIndex = 1
         Me.cmbMonth.Visible = False
         '
-        'ComboBox1
+        'cmbGroup
         '
-        Me.ComboBox1.FormattingEnabled = True
-        Me.ComboBox1.Items.AddRange(New Object() {"خانگی ", "صنعتی", "نیمه صنعتی"})
-        Me.ComboBox1.Location = New System.Drawing.Point(508, 45)
-        Me.ComboBox1.Name = "ComboBox1"
-        Me.ComboBox1.Size = New System.Drawing.Size(144, 24)
-        Me.ComboBox1.TabIndex = 1
-        Me.ComboBox1.Visible = False
+        Me.cmbGroup.FormattingEnabled = True
+        Me.cmbGroup.Items.AddRange(New Object() {"خانگی ", "صنعتی", "نیمه صنعتی"})
+        Me.cmbGroup.Location = New System.Drawing.Point(508, 45)
+        Me.cmbGroup.Name = "cmbGroup"
+        Me.cmbGroup.Size = New System.Drawing.Size(144, 24)
+        Me.cmbGroup.TabIndex = 1
+        Me.cmbGroup.Visible = False
         '
         'BtnRefr
         '
@@ -312,7 +312,7 @@ Partial Class FrmSearch
     Friend WithEvents txtSearch As System.Windows.Forms.TextBox
     Friend WithEvents cmbSearch As System.Windows.Forms.ComboBox
     Friend WithEvents BtnRefr As System.Windows.Forms.Button
-    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbGroup As System.Windows.Forms.ComboBox
     Friend WithEvents cmbMonth As System.Windows.Forms.ComboBox
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox

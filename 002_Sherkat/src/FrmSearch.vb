@@ -4,17 +4,15 @@ Public Class FrmSearch
     Private ObjCon_Search As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & My.Application.Info.DirectoryPath & "\db.mdb")
     Dim da As OleDbDataAdapter
     Dim ds As New DataSet
-    Dim daa As New OleDbDataAdapter
-    Dim dss As New DataSet
     Dim strSql As String
-    Public strQ
+    Public strQ As String
     Public bolStatus As Boolean
     Private Sub FrmSearch_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        s()
+        showINF()
         DGVS.ReadOnly = True
         ' Setting the index raises SelectedIndexChanged, which hides both overlay combo boxes.
         cmbSearch.SelectedIndex = 0
-        ComboBox1.SelectedIndex = 0
+        cmbGroup.SelectedIndex = 0
     End Sub
 
     Private Sub BtnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSearch.Click
@@ -46,7 +44,7 @@ Public Class FrmSearch
                     strValue = cmbMonth.Text
                 Case 6
                     strSql = "Select * From Tbl_db Where [Group]=?"
-                    strValue = ComboBox1.Text
+                    strValue = cmbGroup.Text
                 Case 7
                     strSql = "Select * From Tbl_db Where Adr=?"
                 Case 8
@@ -76,13 +74,13 @@ Public Class FrmSearch
             ObjCon_Search.Close()
         End Try
     End Sub
-    Public Sub s()
+    Public Sub showINF()
         Try
-            ' False loads the whole table; True runs the text in Fcode.TextBox1 as the query.
+            ' False loads the whole table; True runs the text in Fcode.txtSQL as the query.
             If bolStatus = False Then
                 strQ = "Select * From Tbl_db"
             Else
-                strQ = Fcode.TextBox1.Text
+                strQ = Fcode.txtSQL.Text
             End If
             Dim ObjCon As New OleDbConnection
             Dim da As New OleDbDataAdapter
@@ -94,7 +92,7 @@ Public Class FrmSearch
             da.SelectCommand = New OleDbCommand
             da.SelectCommand.Connection = ObjCon
             da.SelectCommand.CommandType = CommandType.Text
-            da.SelectCommand.CommandText = CStr(strQ)
+            da.SelectCommand.CommandText = strQ
             ObjCon.Open()
             Try
                 da.Fill(ds, "Tbl_db")
@@ -127,7 +125,7 @@ Public Class FrmSearch
     End Sub
 
     Private Sub BtnRefr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnRefr.Click
-        s()
+        showINF()
     End Sub
 
     Private Sub BtnEnd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEnd.Click
@@ -136,9 +134,9 @@ Public Class FrmSearch
 
     Private Sub cmbSearch_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSearch.SelectedIndexChanged
         If cmbSearch.SelectedIndex = 6 Then
-            ComboBox1.Visible = True
+            cmbGroup.Visible = True
         Else
-            ComboBox1.Visible = False
+            cmbGroup.Visible = False
         End If
         If cmbSearch.SelectedIndex = 5 Then
             cmbMonth.DropDownStyle = ComboBoxStyle.DropDownList
@@ -154,7 +152,7 @@ Public Class FrmSearch
     End Sub
 
     Private Sub BtnAllReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAllReport.Click
-        s()
+        showINF()
         FrmReport.Show()
     End Sub
 

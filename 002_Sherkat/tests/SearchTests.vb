@@ -55,15 +55,15 @@ Public Class SearchTests
         Seed({"1003", "رضا", "خانگی  ", "آبان"})
         search.txtSearch.Text = "مریم"
         search.cmbSearch.SelectedIndex = 6
-        Assert.True(search.ComboBox1.Visible)
+        Assert.True(search.cmbGroup.Visible)
         Assert.False(search.cmbMonth.Visible)
-        search.ComboBox1.SelectedIndex = 0
+        search.cmbGroup.SelectedIndex = 0
         search.BtnSearch.PerformClick()
         Assert.Equal({"1001", "1003"}, Shown(search.DGVS))
 
         search.cmbSearch.SelectedIndex = 5
         Assert.True(search.cmbMonth.Visible)
-        Assert.False(search.ComboBox1.Visible)
+        Assert.False(search.cmbGroup.Visible)
         search.cmbMonth.SelectedIndex = 7
         search.BtnSearch.PerformClick()
         Assert.Equal({"1002", "1003"}, Shown(search.DGVS))
@@ -87,7 +87,7 @@ Public Class SearchTests
     Public Sub ConsoleRunsTheTypedStatementUntilItCloses()
         Dim search As Global.Sherkat.FrmSearch = OpenSearch()
         Dim console As Global.Sherkat.Fcode = Open(Of Global.Sherkat.Fcode)(search.BtnProgramming)
-        console.TextBox1.Text = "Select * From Tbl_db Where [Group]='صنعتی'"
+        console.txtSQL.Text = "Select * From Tbl_db Where [Group]='صنعتی'"
         console.BtnSQL.PerformClick()
         Assert.Equal({"1002"}, Shown(search.DGVS))
         console.BtnEnd.PerformClick()
@@ -99,7 +99,7 @@ Public Class SearchTests
     Public Sub ConsoleShowsTheErrorOfAFailingStatement()
         Dim search As Global.Sherkat.FrmSearch = OpenSearch()
         Dim console As Global.Sherkat.Fcode = Open(Of Global.Sherkat.Fcode)(search.BtnProgramming)
-        console.TextBox1.Text = "Select * From Nowhere"
+        console.txtSQL.Text = "Select * From Nowhere"
         Assert.Contains("Nowhere", Answering(Sub() console.BtnSQL.PerformClick()).Single())
     End Sub
 End Class
