@@ -2,16 +2,11 @@ Imports System.Data.OleDb
 
 Public Class FrmAdd
 
-    Dim ObjCon_Add As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & My.Application.Info.DirectoryPath & "\db.mdb")
-    Dim Com_add As New OleDbCommand
-    Dim i As Integer
-    Dim strSql As String
-
     Private Sub Btn_New_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_New.Click
-        Cheeck()
+        Check()
     End Sub
 
-    Private Sub Cheeck()
+    Private Sub Check()
         Try
 
             If txtNumFact.Text = "" Or txtNameCustomer.Text = "" Then
@@ -22,13 +17,13 @@ Public Class FrmAdd
             End If
 
             Dim ObjCon_Add As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & My.Application.Info.DirectoryPath & "\db.mdb")
-            Dim ObjCom_test_Exit_NumFact As New OleDbCommand("Select * From Tbl_db Where NumFact=@NumFact", ObjCon_Add)
-            ObjCom_test_Exit_NumFact.Parameters.AddWithValue("@NumFact", txtNumFact.Text)
+            Dim ObjCom_test_Exist_NumFact As New OleDbCommand("Select * From Tbl_db Where NumFact=@NumFact", ObjCon_Add)
+            ObjCom_test_Exist_NumFact.Parameters.AddWithValue("@NumFact", txtNumFact.Text)
 
             Dim MyReader As OleDbDataReader
             Dim NumFact As Integer?
             ObjCon_Add.Open()
-            MyReader = ObjCom_test_Exit_NumFact.ExecuteReader
+            MyReader = ObjCom_test_Exist_NumFact.ExecuteReader
             While MyReader.Read
                 NumFact = CInt(MyReader("NumFact"))
             End While
@@ -64,12 +59,7 @@ Public Class FrmAdd
 
         Try
             Dim ObjCon_Add As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & My.Application.Info.DirectoryPath & "\db.mdb")
-            Dim Obj_RecordAdaptor As New OleDbDataAdapter
             Dim Com_RecordADD As OleDbCommand
-            Dim Group As String
-            Dim Month As String
-            Group = cmbGroup.Text
-            Month = cmbMonth.Text
 
 
             Com_RecordADD = New OleDbCommand( _
@@ -123,7 +113,7 @@ Public Class FrmAdd
 
     Private Sub FrmAdd_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         If e.KeyData = Keys.Enter Then
-            Cheeck()
+            Check()
         End If
     End Sub
 
