@@ -12,7 +12,7 @@ Public Class FrmDelete
     End Sub
 
     Private Sub BtnDeleteAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDeleteAll.Click
-        Dim ConnectionString As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\db.mdb")
+        Dim ObjCon As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\db.mdb")
 
         ' The confirmation comes before any database work, so answering No leaves the table
         ' untouched.
@@ -20,18 +20,18 @@ Public Class FrmDelete
 
         Dim cmd As New OleDbCommand
 
-        cmd.Connection = ConnectionString
+        cmd.Connection = ObjCon
         cmd.CommandType = CommandType.Text
         ' There is no WHERE clause, so every row of Tbl_db is removed.
         cmd.CommandText = "Delete * From Tbl_db"
         Try
-            ConnectionString.Open()
+            ObjCon.Open()
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox(ex.Message)
             Exit Sub
         Finally
-            ConnectionString.Close()
+            ObjCon.Close()
         End Try
         txtDelete.Text = ""
         showINF()
@@ -43,7 +43,7 @@ Public Class FrmDelete
     End Sub
     Public Sub del()
         Try
-            Dim ConnectionString As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\db.mdb")
+            Dim ObjCon As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\db.mdb")
             ' An empty box is rejected before the numeric check and before any connection is
             ' opened.
             If txtDelete.Text = "" Then
@@ -59,7 +59,7 @@ Public Class FrmDelete
 
             Dim cmd As New OleDbCommand
 
-            cmd.Connection = ConnectionString
+            cmd.Connection = ObjCon
             cmd.CommandType = CommandType.Text
             ' OleDb binds parameters by position, not name, so the AddWithValue order must follow
             ' the placeholder order.
@@ -67,11 +67,11 @@ Public Class FrmDelete
 
             cmd.Parameters.AddWithValue("@NumFact", Me.txtDelete.Text)
 
-            ConnectionString.Open()
+            ObjCon.Open()
             Try
                 cmd.ExecuteNonQuery()
             Finally
-                ConnectionString.Close()
+                ObjCon.Close()
             End Try
             txtDelete.Text = ""
             MessageBox.Show("عملیات با موفقیت انجام شد", "", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
@@ -81,11 +81,11 @@ Public Class FrmDelete
         End Try
     End Sub
     Private Sub showINF()
-        Dim ConnectionString As New OleDbConnection
+        Dim ObjCon As New OleDbConnection
         Dim DataAdapter As New OleDbDataAdapter
         Dim Data As New DataSet
 
-        ConnectionString.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\db.mdb"
+        ObjCon.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\db.mdb"
 
         ' Clearing the old binding first is required, because a second binding on the same
         ' property throws.
@@ -93,14 +93,14 @@ Public Class FrmDelete
         DGVD.DataBindings.Clear()
         DGVD.ReadOnly = True
         DataAdapter.SelectCommand = New OleDbCommand
-        DataAdapter.SelectCommand.Connection = ConnectionString
+        DataAdapter.SelectCommand.Connection = ObjCon
         DataAdapter.SelectCommand.CommandType = CommandType.Text
         DataAdapter.SelectCommand.CommandText = "Select * From Tbl_db"
-        ConnectionString.Open()
+        ObjCon.Open()
         Try
             DataAdapter.Fill(Data, "Tbl_db")
         Finally
-            ConnectionString.Close()
+            ObjCon.Close()
         End Try
 
         DGVD.DataBindings.Add(New System.Windows.Forms.Binding("datasource", Data, "Tbl_db"))
@@ -121,7 +121,7 @@ Public Class FrmDelete
         DGVD.Columns("Other").HeaderText = "دیگر"
     End Sub
 
-    Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVD.CellClick
+    Private Sub DGVD_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVD.CellClick
         ' Clicking a row copies its invoice number, so Delete acts on that row.
         If DGVD.CurrentRow Is Nothing Then Exit Sub
         txtDelete.Text = Convert.ToString(DGVD.CurrentRow.Cells("NumFact").Value)

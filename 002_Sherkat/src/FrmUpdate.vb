@@ -12,32 +12,32 @@ Public Class FrmUpdate
                 Exit Sub
             End If
             Dim connect As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & My.Application.Info.DirectoryPath & "\db.mdb")
-            Dim T As String = mskDate.Text
+            Dim DateFact As String = mskDate.Text
             ' When the today's-date box is checked, the value from DateShamsi replaces whatever
             ' was typed in the masked date.
             If ChDate.Checked = True Then
-                T = DateShamsi()
+                DateFact = DateShamsi()
             End If
             ' OleDb ignores parameter names and binds by position, so the AddWithValue calls below
             ' must stay in the same order as the placeholders here. Month, Group and Date are
             ' bracketed because they are reserved words in Jet SQL.
-            Dim Add As New OleDbCommand("UPDATE Tbl_db SET NameCustomer=@NameCustomer,City=@City,Masoolpey=@Masoolpey,MasoolNasb=@MasoolNasb,[Month]=@Month,[Group]=@Group,Adr=@Adr,Mobile=@Mobile,Tell=@Tell,[Date]=@Date,other=@other WHERE NumFact=@NumFact", connect)
-            Add.Parameters.AddWithValue("@NameCustomer", txtNameCustomer.Text)
-            Add.Parameters.AddWithValue("@City", txtCity.Text)
-            Add.Parameters.AddWithValue("@Masoolpey", txtMasoolPey.Text)
-            Add.Parameters.AddWithValue("@MasoolNasb", txtMasoolNasb.Text)
-            Add.Parameters.AddWithValue("@Month", cmbMonth.Text)
-            Add.Parameters.AddWithValue("@Group", cmbGroup.Text)
-            Add.Parameters.AddWithValue("@Adr", txtadr.Text)
-            Add.Parameters.AddWithValue("@Mobile", txtmobile.Text)
-            Add.Parameters.AddWithValue("@Tell", txtTell.Text)
-            Add.Parameters.AddWithValue("@Date", T)
-            Add.Parameters.AddWithValue("@other", txtOther.Text)
-            Add.Parameters.AddWithValue("@NumFact", txtNumFact.Text)
+            Dim Com_RecordUpdate As New OleDbCommand("UPDATE Tbl_db SET NameCustomer=@NameCustomer,City=@City,Masoolpey=@Masoolpey,MasoolNasb=@MasoolNasb,[Month]=@Month,[Group]=@Group,Adr=@Adr,Mobile=@Mobile,Tell=@Tell,[Date]=@Date,other=@other WHERE NumFact=@NumFact", connect)
+            Com_RecordUpdate.Parameters.AddWithValue("@NameCustomer", txtNameCustomer.Text)
+            Com_RecordUpdate.Parameters.AddWithValue("@City", txtCity.Text)
+            Com_RecordUpdate.Parameters.AddWithValue("@Masoolpey", txtMasoolPey.Text)
+            Com_RecordUpdate.Parameters.AddWithValue("@MasoolNasb", txtMasoolNasb.Text)
+            Com_RecordUpdate.Parameters.AddWithValue("@Month", cmbMonth.Text)
+            Com_RecordUpdate.Parameters.AddWithValue("@Group", cmbGroup.Text)
+            Com_RecordUpdate.Parameters.AddWithValue("@Adr", txtadr.Text)
+            Com_RecordUpdate.Parameters.AddWithValue("@Mobile", txtmobile.Text)
+            Com_RecordUpdate.Parameters.AddWithValue("@Tell", txtTell.Text)
+            Com_RecordUpdate.Parameters.AddWithValue("@Date", DateFact)
+            Com_RecordUpdate.Parameters.AddWithValue("@other", txtOther.Text)
+            Com_RecordUpdate.Parameters.AddWithValue("@NumFact", txtNumFact.Text)
             connect.Open()
             Try
                 ' No row holds that invoice number: the typed invoice stays in the form.
-                If Add.ExecuteNonQuery() = 0 Then
+                If Com_RecordUpdate.ExecuteNonQuery() = 0 Then
                     MessageBox.Show("شماره فاکتور وارد شده در بانک اطلاعاتی وجود ندارد", "")
                     Exit Sub
                 End If
